@@ -229,7 +229,7 @@ Public Class Form1
             Dim Onlineversion As String 'onlineversion
 
 
-            Onlineversion = UpdateClient.DownloadString("https://projects.example/crypt/version.ini")
+            Onlineversion = UpdateClient.DownloadString(System.Configuration.ConfigurationManager.AppSettings("UpdateUrl"))
 
             If Currentversion <> Onlineversion Then ' version vergleich
                 updatefound.Show() ' wenn nicht gleich update

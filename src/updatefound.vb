@@ -1,0 +1,3 @@
+Public Class updatefound
+
+End Class

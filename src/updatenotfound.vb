@@ -1,0 +1,3 @@
+Public Class updatenotfound
+
+End Class
