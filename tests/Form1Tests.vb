@@ -1,0 +1,153 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+'Jede Aufgabe des Hauptfensters, so wie ein Benutzer sie anklickt.
+Public Class Form1Tests
+    Implements IDisposable
+
+    'Verschlüsselt mit dem Passwort "richtig", IV 00..0F, Text "Geheime Nachricht"
+    Private Const Verschluesselt As String = "AAECAwQFBgcICQoLDA0OD56j6gppQopkXUFOi15lu08HbuyZQfpiXFCmOFdeN1Zj"
+    Private ReadOnly Fenster As New ValtaLin.Form1()
+
+    Public Sub New()
+        Fenster.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Fenster.Close()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub VerschluesselnUndEntschluesselnGibtDenTextZurueck()
+        Const Text As String = "Grüße aus Köln: ein Text über mehrere AES-Blöcke, mit Umlauten äöü ÄÖÜ ß."
+        Fenster.PasswordBox.Text = "geheim"
+        Fenster.PlainTextBox.Text = Text
+        Fenster.EncryptButton.PerformClick()
+        Assert.Equal("", Fenster.PlainTextBox.Text)
+        Assert.NotEqual(Text, Fenster.OutputBox.Text)
+        Fenster.DecryptButton.PerformClick()
+        Assert.Equal(Text, Fenster.PlainTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EntschluesselnLiestIVUndMD5Schluessel_FehlerZeigenMeldung()
+        Fenster.PasswordBox.Text = "richtig"
+        Fenster.OutputBox.Text = Verschluesselt
+        Fenster.DecryptButton.PerformClick()
+        Assert.Equal("Geheime Nachricht", Fenster.PlainTextBox.Text)
+
+        Fenster.PlainTextBox.Text = ""
+        Fenster.PasswordBox.Text = "falsch"
+        Assert.Equal("Ein Eingabefehler ist unterlaufen.", MeldungBeiKlick(Fenster.DecryptButton))
+        Assert.Equal("", Fenster.PlainTextBox.Text)
+
+        Fenster.PasswordBox.Text = "richtig"
+        Fenster.OutputBox.Text = "kein Base64!"
+        Assert.Equal("Ein Eingabefehler ist unterlaufen.", MeldungBeiKlick(Fenster.DecryptButton))
+    End Sub
+
+    <Fact>
+    Public Sub KopierenUndEinfuegenInBeidenBoxen()
+        Fenster.PlainTextBox.Text = "links"
+        Fenster.CopyInputButton.PerformClick()
+        Fenster.PasteOutputButton.PerformClick()
+        Assert.Equal("links", Fenster.OutputBox.Text)
+
+        Fenster.OutputBox.Text = "rechts"
+        Fenster.CopyOutputButton.PerformClick()
+        Fenster.PasteInputButton.PerformClick()
+        Assert.Equal("rechts", Fenster.PlainTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Base64AlsTxtSpeichernUndOeffnen()
+        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+        Fenster.OutputBox.Text = "QUJD"
+        DateiImDialog(Datei, Fenster.SaveOutputButton)
+        Assert.Equal("QUJD", IO.File.ReadAllText(Datei))
+
+        Fenster.OutputBox.Text = ""
+        DateiImDialog(Datei, Fenster.OpenOutputButton)
+        Assert.Equal("QUJD", Fenster.OutputBox.Text)
+        IO.File.Delete(Datei)
+    End Sub
+
+    <Fact>
+    Public Sub TextAlsRhtSpeichernUndOeffnen()
+        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".rht")
+        Fenster.PlainTextBox.Text = "Klartext äöü"
+        DateiImDialog(Datei, Fenster.SaveInputButton)
+        Assert.Equal("Klartext äöü", IO.File.ReadAllText(Datei))
+
+        Fenster.PlainTextBox.Text = ""
+        DateiImDialog(Datei, Fenster.OpenInputButton)
+        Assert.Equal("Klartext äöü", Fenster.PlainTextBox.Text)
+        IO.File.Delete(Datei)
+    End Sub
+
+    <Fact>
+    Public Sub SetNilDataLeertNurSeineBox()
+        Fenster.PlainTextBox.Text = "links"
+        Fenster.OutputBox.Text = "rechts"
+        Fenster.ClearInputButton.PerformClick()
+        Assert.Equal("", Fenster.PlainTextBox.Text)
+        Assert.Equal("rechts", Fenster.OutputBox.Text)
+        Fenster.ClearOutputButton.PerformClick()
+        Assert.Equal("", Fenster.OutputBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ShowItZeigtUndVerbirgtDasPasswort()
+        Fenster.ShowPasswordCheckBox.Checked = True 'wie ein Klick auf das Kästchen
+        Assert.False(Fenster.PasswordBox.UseSystemPasswordChar)
+        Fenster.ShowPasswordCheckBox.Checked = False
+        Assert.True(Fenster.PasswordBox.UseSystemPasswordChar)
+    End Sub
+
+    <Fact>
+    Public Sub BeendenSchliesstUndLeertDieZwischenablage()
+        Clipboard.SetText("vertraulich")
+        Fenster.ExitMenuItem.PerformClick()
+        Assert.True(Fenster.IsDisposed)
+        Assert.NotEqual("vertraulich", Clipboard.GetText())
+    End Sub
+
+    'Beantwortet den Dialog, den der Klick öffnet: Dateiname eintragen, dann AcceptButton.
+    Private Shared Sub DateiImDialog(ByVal Datei As String, ByVal Knopf As Button)
+        BeantworteDialog(Sub(Dialog)
+                             Dim Namensfeld = AlleControls(Dialog).OfType(Of ComboBox)().First(Function(c) c.Text = "")
+                             Namensfeld.Text = Datei
+                             Dialog.AcceptButton.PerformClick()
+                         End Sub)
+        Knopf.PerformClick()
+    End Sub
+
+    'Klickt und gibt den Text der Meldung zurück, die der Klick zeigt; OK schließt sie.
+    Friend Shared Function MeldungBeiKlick(ByVal Knopf As Object) As String
+        Dim Meldung As String = Nothing
+        BeantworteDialog(Sub(Dialog)
+                             Meldung = CStr(Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialog))
+                             Dialog.AcceptButton.PerformClick()
+                         End Sub)
+        Knopf.PerformClick()
+        Return Meldung
+    End Function
+
+    Private Shared Sub BeantworteDialog(ByVal Antwort As Action(Of Form))
+        Dim Uhr As New Timer With {.Interval = 100}
+        AddHandler Uhr.Tick, Sub()
+                                 Dim Dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                 If Dialog Is Nothing Then Return
+                                 Uhr.Dispose()
+                                 Antwort(Dialog)
+                             End Sub
+        Uhr.Start()
+    End Sub
+
+    Private Shared Function AlleControls(ByVal Eltern As Control) As IEnumerable(Of Control)
+        Return Eltern.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AlleControls(c)))
+    End Function
+
+End Class
