@@ -13,7 +13,6 @@ Public Class Form1Tests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Fenster.Close()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Close()
         Next
@@ -63,28 +62,12 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Base64AlsTxtSpeichernUndOeffnen()
-        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
-        Fenster.OutputBox.Text = "QUJD"
-        DateiImDialog(Datei, Fenster.SaveOutputButton)
-        Assert.Equal("QUJD", IO.File.ReadAllText(Datei))
-
-        Fenster.OutputBox.Text = ""
-        DateiImDialog(Datei, Fenster.OpenOutputButton)
-        Assert.Equal("QUJD", Fenster.OutputBox.Text)
-        IO.File.Delete(Datei)
+        SpeichernUndOeffnen(Fenster.OutputBox, Fenster.SaveOutputButton, Fenster.OpenOutputButton, ".txt")
     End Sub
 
     <Fact>
     Public Sub TextAlsRhtSpeichernUndOeffnen()
-        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".rht")
-        Fenster.PlainTextBox.Text = "Klartext äöü"
-        DateiImDialog(Datei, Fenster.SaveInputButton)
-        Assert.Equal("Klartext äöü", IO.File.ReadAllText(Datei))
-
-        Fenster.PlainTextBox.Text = ""
-        DateiImDialog(Datei, Fenster.OpenInputButton)
-        Assert.Equal("Klartext äöü", Fenster.PlainTextBox.Text)
-        IO.File.Delete(Datei)
+        SpeichernUndOeffnen(Fenster.PlainTextBox, Fenster.SaveInputButton, Fenster.OpenInputButton, ".rht")
     End Sub
 
     <Fact>
@@ -114,6 +97,19 @@ Public Class Form1Tests
         Assert.NotEqual("vertraulich", Clipboard.GetText())
     End Sub
 
+    'Load File speichert die Box, Open file liest sie wieder ein.
+    Private Shared Sub SpeichernUndOeffnen(ByVal Box As TextBox, ByVal Speichern As Button, ByVal Oeffnen As Button, ByVal Endung As String)
+        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & Endung)
+        Box.Text = "Inhalt äöü QUJD"
+        DateiImDialog(Datei, Speichern)
+        Assert.Equal("Inhalt äöü QUJD", IO.File.ReadAllText(Datei))
+
+        Box.Text = ""
+        DateiImDialog(Datei, Oeffnen)
+        Assert.Equal("Inhalt äöü QUJD", Box.Text)
+        IO.File.Delete(Datei)
+    End Sub
+
     'Beantwortet den Dialog, den der Klick öffnet: Dateiname eintragen, dann AcceptButton.
     Private Shared Sub DateiImDialog(ByVal Datei As String, ByVal Knopf As Button)
         BeantworteDialog(Sub(Dialog)
@@ -125,6 +121,7 @@ Public Class Form1Tests
     End Sub
 
     'Klickt und gibt den Text der Meldung zurück, die der Klick zeigt; OK schließt sie.
+    'Monos Meldungsfenster hat für den Text kein Control: er steht im Feld msgbox_text.
     Friend Shared Function MeldungBeiKlick(ByVal Knopf As Object) As String
         Dim Meldung As String = Nothing
         BeantworteDialog(Sub(Dialog)
