@@ -1,12 +1,13 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-'Jede Aufgabe des Hauptfensters, so wie ein Benutzer sie anklickt.
+'Jede Aufgabe des Hauptfensters und des Hilfe-Menüs, so wie ein Benutzer sie anklickt.
 Public Class Form1Tests
     Implements IDisposable
 
     'Verschlüsselt mit dem Passwort "richtig", IV 00..0F, Text "Geheime Nachricht"
     Private Const Verschluesselt As String = "AAECAwQFBgcICQoLDA0OD56j6gppQopkXUFOi15lu08HbuyZQfpiXFCmOFdeN1Zj"
     Private ReadOnly Fenster As New ValtaLin.Form1()
+    Private ReadOnly Programmversion As String = GetType(ValtaLin.Form1).Assembly.GetName().Version.ToString() & " - 13371337"
 
     Public Sub New()
         Fenster.Show()
@@ -97,6 +98,50 @@ Public Class Form1Tests
         Assert.NotEqual("vertraulich", Clipboard.GetText())
     End Sub
 
+    <Fact>
+    Public Sub UeberOrgnizationZeigtEigenschaftenMitVersion()
+        Fenster.InfoMenuItem.PerformClick()
+        Dim Info = Application.OpenForms.OfType(Of ValtaLin.Eigenschaften)().Single()
+        Assert.Contains("Version " & GetType(ValtaLin.Form1).Assembly.GetName().Version.ToString(), Info.InfoLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub UpdatePruefenVergleichtDieGeladeneVersion()
+        Using Server(Programmversion)
+            Fenster.CheckUpdateMenuItem.PerformClick()
+        End Using
+        Assert.Single(Application.OpenForms.OfType(Of ValtaLin.updatenotfound)())
+        Assert.Empty(Application.OpenForms.OfType(Of ValtaLin.updatefound)())
+
+        Using Server("9.9.9.9 - 13371337")
+            Fenster.CheckUpdateMenuItem.PerformClick()
+        End Using
+        Assert.Single(Application.OpenForms.OfType(Of ValtaLin.updatefound)())
+    End Sub
+
+    <Fact>
+    Public Sub UpdatePruefenOhneServerZeigtDenFehler()
+        Dim Meldung = MeldungBeiKlick(Fenster.CheckUpdateMenuItem)
+        Assert.StartsWith("Es ist ein Fehler beim Checken die Updates", Meldung)
+        Assert.Empty(Application.OpenForms.OfType(Of ValtaLin.updatefound)())
+        Assert.Empty(Application.OpenForms.OfType(Of ValtaLin.updatenotfound)())
+    End Sub
+
+    'Hilfe, Update Prüfen: beantwortet die Anfrage an die UpdateUrl aus tests/App.config mit dem Text.
+    Private Shared Function Server(ByVal Inhalt As String) As IDisposable
+        Dim Listener As New Net.HttpListener()
+        Listener.Prefixes.Add(New Uri(ConfigurationManager.AppSettings("UpdateUrl")).GetLeftPart(UriPartial.Authority) & "/")
+        Listener.Start()
+        Listener.BeginGetContext(Sub(Ergebnis)
+                                     Dim Anfrage = Listener.EndGetContext(Ergebnis)
+                                     Dim Daten = Text.Encoding.UTF8.GetBytes(Inhalt)
+                                     Anfrage.Response.ContentLength64 = Daten.Length
+                                     Anfrage.Response.OutputStream.Write(Daten, 0, Daten.Length)
+                                     Anfrage.Response.Close()
+                                 End Sub, Nothing)
+        Return Listener
+    End Function
+
     'Load File speichert die Box, Open file liest sie wieder ein.
     Private Shared Sub SpeichernUndOeffnen(ByVal Box As TextBox, ByVal Speichern As Button, ByVal Oeffnen As Button, ByVal Endung As String)
         Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & Endung)
@@ -122,7 +167,7 @@ Public Class Form1Tests
 
     'Klickt und gibt den Text der Meldung zurück, die der Klick zeigt; OK schließt sie.
     'Monos Meldungsfenster hat für den Text kein Control: er steht im Feld msgbox_text.
-    Friend Shared Function MeldungBeiKlick(ByVal Knopf As Object) As String
+    Private Shared Function MeldungBeiKlick(ByVal Knopf As Object) As String
         Dim Meldung As String = Nothing
         BeantworteDialog(Sub(Dialog)
                              Meldung = CStr(Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialog))
