@@ -100,7 +100,7 @@ Public Class Form1
                 My.Computer.FileSystem.WriteAllText(SaveFile, OutputBox.Text, False) ' In Datei nicht anhängen sondern schreiben
 
             Catch ex As Exception
-                Throw (ex)
+                MessageBox.Show("Die Datei konnte nicht gespeichert werden. " + ex.Message)
             End Try
         End If
         Savedlg.Dispose() ' Speicherdialogbox schließen
@@ -152,7 +152,7 @@ Public Class Form1
                 SaveFile = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, Savedlg.FileName) 'Pfadcode
                 My.Computer.FileSystem.WriteAllText(SaveFile, PlainTextBox.Text, False) 'Schreibe
             Catch ex As Exception
-                Throw ex
+                MessageBox.Show("Die Datei konnte nicht gespeichert werden. " + ex.Message)
             End Try
         End If
         Savedlg.Dispose() ''schließe die box

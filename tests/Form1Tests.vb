@@ -153,37 +153,50 @@ Public Class Form1Tests
         DateiImDialog(Datei, Oeffnen)
         Assert.Equal("Inhalt äöü QUJD", Box.Text)
         IO.File.Delete(Datei)
+
+        'In /sys darf auch root nicht schreiben: eine Meldung statt eines Absturzes.
+        Dim Meldung As String = Nothing
+        BeantworteDialog(Sub(Dialog) DateiEintragen(Dialog, "/sys/ValtaLin" & Endung), Sub(Dialog) Meldung = MeldungLesen(Dialog))
+        Speichern.PerformClick()
+        Assert.StartsWith("Die Datei konnte nicht gespeichert werden.", Meldung)
     End Sub
 
-    'Beantwortet den Dialog, den der Klick öffnet: Dateiname eintragen, dann AcceptButton.
+    'Beantwortet den Dialog, den der Klick öffnet, mit dem Dateinamen.
     Private Shared Sub DateiImDialog(ByVal Datei As String, ByVal Knopf As Button)
-        BeantworteDialog(Sub(Dialog)
-                             Dim Namensfeld = AlleControls(Dialog).OfType(Of ComboBox)().First(Function(c) c.Text = "")
-                             Namensfeld.Text = Datei
-                             Dialog.AcceptButton.PerformClick()
-                         End Sub)
+        BeantworteDialog(Sub(Dialog) DateiEintragen(Dialog, Datei))
         Knopf.PerformClick()
     End Sub
 
-    'Klickt und gibt den Text der Meldung zurück, die der Klick zeigt; OK schließt sie.
-    'Monos Meldungsfenster hat für den Text kein Control: er steht im Feld msgbox_text.
+    'Dateiname eintragen, dann AcceptButton.
+    Private Shared Sub DateiEintragen(ByVal Dialog As Form, ByVal Datei As String)
+        AlleControls(Dialog).OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = Datei
+        Dialog.AcceptButton.PerformClick()
+    End Sub
+
+    'Klickt und gibt den Text der Meldung zurück, die der Klick zeigt.
     Private Shared Function MeldungBeiKlick(ByVal Knopf As Object) As String
         Dim Meldung As String = Nothing
-        BeantworteDialog(Sub(Dialog)
-                             Meldung = CStr(Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialog))
-                             Dialog.AcceptButton.PerformClick()
-                         End Sub)
+        BeantworteDialog(Sub(Dialog) Meldung = MeldungLesen(Dialog))
         Knopf.PerformClick()
         Return Meldung
     End Function
 
-    Private Shared Sub BeantworteDialog(ByVal Antwort As Action(Of Form))
+    'Monos Meldungsfenster hat für den Text kein Control: er steht im Feld msgbox_text. OK schließt es.
+    Private Shared Function MeldungLesen(ByVal Dialog As Form) As String
+        MeldungLesen = CStr(Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialog))
+        Dialog.AcceptButton.PerformClick()
+    End Function
+
+    'Beantwortet die Dialoge, die nacheinander aufgehen, jeden mit seiner Antwort.
+    Private Shared Sub BeantworteDialog(ByVal ParamArray Antworten() As Action(Of Form))
         Dim Uhr As New Timer With {.Interval = 100}
+        Dim Beantwortet As New List(Of Form)
         AddHandler Uhr.Tick, Sub()
-                                 Dim Dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                 Dim Dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso Not Beantwortet.Contains(f))
                                  If Dialog Is Nothing Then Return
-                                 Uhr.Dispose()
-                                 Antwort(Dialog)
+                                 Beantwortet.Add(Dialog)
+                                 If Beantwortet.Count = Antworten.Length Then Uhr.Dispose()
+                                 Antworten(Beantwortet.Count - 1)(Dialog)
                              End Sub
         Uhr.Start()
     End Sub
