@@ -124,7 +124,11 @@ Public Class Form1
         End With
 
         If Openlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then ' wenn ok wird file geöffnet
-            OutputBox.Text = My.Computer.FileSystem.ReadAllText(Openlg.FileName)
+            Try
+                OutputBox.Text = My.Computer.FileSystem.ReadAllText(Openlg.FileName)
+            Catch ex As Exception
+                MessageBox.Show("Die Datei konnte nicht geöffnet werden. " + ex.Message)
+            End Try
         End If
     End Sub
 
@@ -176,7 +180,11 @@ Public Class Form1
         End With
 
         If Openlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            PlainTextBox.Text = My.Computer.FileSystem.ReadAllText(Openlg.FileName)
+            Try
+                PlainTextBox.Text = My.Computer.FileSystem.ReadAllText(Openlg.FileName)
+            Catch ex As Exception
+                MessageBox.Show("Die Datei konnte nicht geöffnet werden. " + ex.Message)
+            End Try
         End If
     End Sub
 

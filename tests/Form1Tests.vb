@@ -152,10 +152,17 @@ Public Class Form1Tests
         Box.Text = ""
         DateiImDialog(Datei, Oeffnen)
         Assert.Equal("Inhalt äöü QUJD", Box.Text)
+
+        'Fehler zeigen eine Meldung statt eines Absturzes: eine Datei, die ein anderes Programm
+        'gesperrt hält, und /sys, wo auch root nicht schreiben darf.
+        Dim Meldung As String = Nothing
+        Using Gesperrt As New IO.FileStream(Datei, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+            BeantworteDialog(Sub(Dialog) DateiEintragen(Dialog, Datei), Sub(Dialog) Meldung = MeldungLesen(Dialog))
+            Oeffnen.PerformClick()
+        End Using
+        Assert.StartsWith("Die Datei konnte nicht geöffnet werden.", Meldung)
         IO.File.Delete(Datei)
 
-        'In /sys darf auch root nicht schreiben: eine Meldung statt eines Absturzes.
-        Dim Meldung As String = Nothing
         BeantworteDialog(Sub(Dialog) DateiEintragen(Dialog, "/sys/ValtaLin" & Endung), Sub(Dialog) Meldung = MeldungLesen(Dialog))
         Speichern.PerformClick()
         Assert.StartsWith("Die Datei konnte nicht gespeichert werden.", Meldung)
