@@ -1,7 +1,7 @@
 Public Class Form1
 
     'Verschlüsselung
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncryptButton.Click
+    Private Sub EncryptButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncryptButton.Click
         Try
             Dim Rijndael As New System.Security.Cryptography.RijndaelManaged() 'AES initialisieren
             Dim MD5CryptoService As New System.Security.Cryptography.MD5CryptoServiceProvider() 'Passwort wird mit MD5 Hash gespeichert, um in dekodierbaren Code umgewandelt zu werden.
@@ -27,7 +27,7 @@ Public Class Form1
     End Sub
 
     'Entschlüsselung
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptButton.Click
+    Private Sub DecryptButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptButton.Click
         Try
             Dim Rijndael As New System.Security.Cryptography.RijndaelManaged() ' AES initialisierung
             Dim IVLaenge As Integer = 16 ' ladung
@@ -62,12 +62,12 @@ Public Class Form1
     End Sub
 
     'B64 einfügen
-    Private Sub Clipboard_Inhalt(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteOutputButton.Click
+    Private Sub Clipboard_to_B64(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteOutputButton.Click
         OutputBox.Text = My.Computer.Clipboard.GetText() ' Paste
     End Sub
 
     'Inhalt einfügen
-    Private Sub Clipboard_B64(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteInputButton.Click
+    Private Sub Clipboard_to_Inhalt(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteInputButton.Click
         PlainTextBox.Text = My.Computer.Clipboard.GetText() ' Paste
     End Sub
 
@@ -189,12 +189,12 @@ Public Class Form1
     End Sub
 
     'Button Inh lö
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearInputButton.Click
+    Private Sub ClearInputButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearInputButton.Click
         PlainTextBox.Text = String.Empty 'leert feld
     End Sub
 
     'Button ßase64 lösch
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearOutputButton.Click
+    Private Sub ClearOutputButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearOutputButton.Click
         OutputBox.Text = String.Empty 'Cleared textbox
     End Sub
 
@@ -204,7 +204,7 @@ Public Class Form1
     End Sub
 
     'checkbox show pass
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPasswordCheckBox.CheckedChanged
+    Private Sub ShowPasswordCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPasswordCheckBox.CheckedChanged
         If ShowPasswordCheckBox.Checked = True Then 'Passwort sichtbar
             PasswordBox.UseSystemPasswordChar = False
         End If
@@ -257,7 +257,7 @@ Public Class Form1
     End Sub
 
     'gui klicke alla nich!
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WebsiteLinkLabel.LinkClicked
+    Private Sub WebsiteLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WebsiteLinkLabel.LinkClicked
         Process.Start("https://cryptgui.example/")
     End Sub
 
