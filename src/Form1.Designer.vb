@@ -28,9 +28,9 @@ Partial Class Form1
         Me.OutputBox = New System.Windows.Forms.TextBox()
         Me.EncryptButton = New System.Windows.Forms.Button()
         Me.DecryptButton = New System.Windows.Forms.Button()
-        Me.TitleLabel = New System.Windows.Forms.Label()
-        Me.PasswordLabel = New System.Windows.Forms.Label()
         Me.OutputLabel = New System.Windows.Forms.Label()
+        Me.InputLabel = New System.Windows.Forms.Label()
+        Me.PasswordLabel = New System.Windows.Forms.Label()
         Me.FooterLabel = New System.Windows.Forms.Label()
         Me.CopyOutputButton = New System.Windows.Forms.Button()
         Me.CopyInputButton = New System.Windows.Forms.Button()
@@ -40,10 +40,10 @@ Partial Class Form1
         Me.OpenOutputButton = New System.Windows.Forms.Button()
         Me.SaveInputButton = New System.Windows.Forms.Button()
         Me.OpenInputButton = New System.Windows.Forms.Button()
-        Me.SaveGroup = New System.Windows.Forms.GroupBox()
-        Me.PasteGroup = New System.Windows.Forms.GroupBox()
-        Me.InputGroup = New System.Windows.Forms.GroupBox()
-        Me.OutputGroup = New System.Windows.Forms.GroupBox()
+        Me.OutputFileGroup = New System.Windows.Forms.GroupBox()
+        Me.OutputClipboardGroup = New System.Windows.Forms.GroupBox()
+        Me.InputFileGroup = New System.Windows.Forms.GroupBox()
+        Me.InputClipboardGroup = New System.Windows.Forms.GroupBox()
         Me.ClearInputButton = New System.Windows.Forms.Button()
         Me.ClearOutputButton = New System.Windows.Forms.Button()
         Me.MainMenu = New System.Windows.Forms.MenuStrip()
@@ -57,10 +57,10 @@ Partial Class Form1
         Me.WebsiteLinkLabel = New System.Windows.Forms.LinkLabel()
         Me.InfoBrowser = New System.Windows.Forms.WebBrowser()
         Me.HintLabel = New System.Windows.Forms.Label()
-        Me.SaveGroup.SuspendLayout()
-        Me.PasteGroup.SuspendLayout()
-        Me.InputGroup.SuspendLayout()
-        Me.OutputGroup.SuspendLayout()
+        Me.OutputFileGroup.SuspendLayout()
+        Me.OutputClipboardGroup.SuspendLayout()
+        Me.InputFileGroup.SuspendLayout()
+        Me.InputClipboardGroup.SuspendLayout()
         Me.MainMenu.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -108,34 +108,34 @@ Partial Class Form1
         Me.DecryptButton.Text = "Entschlüsseln"
         Me.DecryptButton.UseVisualStyleBackColor = True
         '
-        'TitleLabel
+        'OutputLabel
         '
-        Me.TitleLabel.AutoSize = True
-        Me.TitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TitleLabel.Location = New System.Drawing.Point(405, 142)
-        Me.TitleLabel.Name = "TitleLabel"
-        Me.TitleLabel.Size = New System.Drawing.Size(175, 18)
-        Me.TitleLabel.TabIndex = 5
-        Me.TitleLabel.Text = "Clipboard encryptet"
+        Me.OutputLabel.AutoSize = True
+        Me.OutputLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OutputLabel.Location = New System.Drawing.Point(405, 142)
+        Me.OutputLabel.Name = "OutputLabel"
+        Me.OutputLabel.Size = New System.Drawing.Size(175, 18)
+        Me.OutputLabel.TabIndex = 5
+        Me.OutputLabel.Text = "Clipboard encryptet"
+        '
+        'InputLabel
+        '
+        Me.InputLabel.AutoSize = True
+        Me.InputLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.InputLabel.Location = New System.Drawing.Point(190, 142)
+        Me.InputLabel.Name = "InputLabel"
+        Me.InputLabel.Size = New System.Drawing.Size(174, 18)
+        Me.InputLabel.TabIndex = 6
+        Me.InputLabel.Text = "Clipboard Decrpyted"
         '
         'PasswordLabel
         '
         Me.PasswordLabel.AutoSize = True
-        Me.PasswordLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PasswordLabel.Location = New System.Drawing.Point(190, 142)
+        Me.PasswordLabel.Location = New System.Drawing.Point(201, 90)
         Me.PasswordLabel.Name = "PasswordLabel"
-        Me.PasswordLabel.Size = New System.Drawing.Size(174, 18)
-        Me.PasswordLabel.TabIndex = 6
-        Me.PasswordLabel.Text = "Clipboard Decrpyted"
-        '
-        'OutputLabel
-        '
-        Me.OutputLabel.AutoSize = True
-        Me.OutputLabel.Location = New System.Drawing.Point(201, 90)
-        Me.OutputLabel.Name = "OutputLabel"
-        Me.OutputLabel.Size = New System.Drawing.Size(53, 13)
-        Me.OutputLabel.TabIndex = 7
-        Me.OutputLabel.Text = "Passwort"
+        Me.PasswordLabel.Size = New System.Drawing.Size(53, 13)
+        Me.PasswordLabel.TabIndex = 7
+        Me.PasswordLabel.Text = "Passwort"
         '
         'FooterLabel
         '
@@ -229,49 +229,49 @@ Partial Class Form1
         Me.OpenInputButton.Text = "Open file"
         Me.OpenInputButton.UseVisualStyleBackColor = True
         '
-        'SaveGroup
+        'OutputFileGroup
         '
-        Me.SaveGroup.Controls.Add(Me.OpenOutputButton)
-        Me.SaveGroup.Controls.Add(Me.SaveOutputButton)
-        Me.SaveGroup.Location = New System.Drawing.Point(642, 70)
-        Me.SaveGroup.Name = "SaveGroup"
-        Me.SaveGroup.Size = New System.Drawing.Size(114, 41)
-        Me.SaveGroup.TabIndex = 65
-        Me.SaveGroup.TabStop = False
-        Me.SaveGroup.Text = "Functions"
+        Me.OutputFileGroup.Controls.Add(Me.OpenOutputButton)
+        Me.OutputFileGroup.Controls.Add(Me.SaveOutputButton)
+        Me.OutputFileGroup.Location = New System.Drawing.Point(642, 70)
+        Me.OutputFileGroup.Name = "OutputFileGroup"
+        Me.OutputFileGroup.Size = New System.Drawing.Size(114, 41)
+        Me.OutputFileGroup.TabIndex = 65
+        Me.OutputFileGroup.TabStop = False
+        Me.OutputFileGroup.Text = "Functions"
         '
-        'PasteGroup
+        'OutputClipboardGroup
         '
-        Me.PasteGroup.Controls.Add(Me.PasteOutputButton)
-        Me.PasteGroup.Controls.Add(Me.CopyOutputButton)
-        Me.PasteGroup.Location = New System.Drawing.Point(634, 113)
-        Me.PasteGroup.Name = "PasteGroup"
-        Me.PasteGroup.Size = New System.Drawing.Size(122, 41)
-        Me.PasteGroup.TabIndex = 66
-        Me.PasteGroup.TabStop = False
-        Me.PasteGroup.Text = "Clipboard"
+        Me.OutputClipboardGroup.Controls.Add(Me.PasteOutputButton)
+        Me.OutputClipboardGroup.Controls.Add(Me.CopyOutputButton)
+        Me.OutputClipboardGroup.Location = New System.Drawing.Point(634, 113)
+        Me.OutputClipboardGroup.Name = "OutputClipboardGroup"
+        Me.OutputClipboardGroup.Size = New System.Drawing.Size(122, 41)
+        Me.OutputClipboardGroup.TabIndex = 66
+        Me.OutputClipboardGroup.TabStop = False
+        Me.OutputClipboardGroup.Text = "Clipboard"
         '
-        'InputGroup
+        'InputFileGroup
         '
-        Me.InputGroup.Controls.Add(Me.SaveInputButton)
-        Me.InputGroup.Controls.Add(Me.OpenInputButton)
-        Me.InputGroup.Location = New System.Drawing.Point(15, 70)
-        Me.InputGroup.Name = "InputGroup"
-        Me.InputGroup.Size = New System.Drawing.Size(113, 43)
-        Me.InputGroup.TabIndex = 67
-        Me.InputGroup.TabStop = False
-        Me.InputGroup.Text = "Functions"
+        Me.InputFileGroup.Controls.Add(Me.SaveInputButton)
+        Me.InputFileGroup.Controls.Add(Me.OpenInputButton)
+        Me.InputFileGroup.Location = New System.Drawing.Point(15, 70)
+        Me.InputFileGroup.Name = "InputFileGroup"
+        Me.InputFileGroup.Size = New System.Drawing.Size(113, 43)
+        Me.InputFileGroup.TabIndex = 67
+        Me.InputFileGroup.TabStop = False
+        Me.InputFileGroup.Text = "Functions"
         '
-        'OutputGroup
+        'InputClipboardGroup
         '
-        Me.OutputGroup.Controls.Add(Me.PasteInputButton)
-        Me.OutputGroup.Controls.Add(Me.CopyInputButton)
-        Me.OutputGroup.Location = New System.Drawing.Point(15, 114)
-        Me.OutputGroup.Name = "OutputGroup"
-        Me.OutputGroup.Size = New System.Drawing.Size(122, 44)
-        Me.OutputGroup.TabIndex = 68
-        Me.OutputGroup.TabStop = False
-        Me.OutputGroup.Text = "Clipboard"
+        Me.InputClipboardGroup.Controls.Add(Me.PasteInputButton)
+        Me.InputClipboardGroup.Controls.Add(Me.CopyInputButton)
+        Me.InputClipboardGroup.Location = New System.Drawing.Point(15, 114)
+        Me.InputClipboardGroup.Name = "InputClipboardGroup"
+        Me.InputClipboardGroup.Size = New System.Drawing.Size(122, 44)
+        Me.InputClipboardGroup.TabIndex = 68
+        Me.InputClipboardGroup.TabStop = False
+        Me.InputClipboardGroup.Text = "Clipboard"
         '
         'ClearInputButton
         '
@@ -396,19 +396,19 @@ Partial Class Form1
         Me.Controls.Add(Me.ShowPasswordCheckBox)
         Me.Controls.Add(Me.ClearOutputButton)
         Me.Controls.Add(Me.ClearInputButton)
-        Me.Controls.Add(Me.InputGroup)
+        Me.Controls.Add(Me.InputFileGroup)
         Me.Controls.Add(Me.FooterLabel)
-        Me.Controls.Add(Me.OutputLabel)
         Me.Controls.Add(Me.PasswordLabel)
-        Me.Controls.Add(Me.TitleLabel)
+        Me.Controls.Add(Me.InputLabel)
+        Me.Controls.Add(Me.OutputLabel)
         Me.Controls.Add(Me.DecryptButton)
         Me.Controls.Add(Me.EncryptButton)
         Me.Controls.Add(Me.OutputBox)
         Me.Controls.Add(Me.PasswordBox)
         Me.Controls.Add(Me.PlainTextBox)
-        Me.Controls.Add(Me.PasteGroup)
-        Me.Controls.Add(Me.SaveGroup)
-        Me.Controls.Add(Me.OutputGroup)
+        Me.Controls.Add(Me.OutputClipboardGroup)
+        Me.Controls.Add(Me.OutputFileGroup)
+        Me.Controls.Add(Me.InputClipboardGroup)
         Me.Controls.Add(Me.MainMenu)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -416,10 +416,10 @@ Partial Class Form1
         Me.MaximizeBox = False
         Me.Name = "Form1"
         Me.Text = "ValtaLin 2.0beta"
-        Me.SaveGroup.ResumeLayout(False)
-        Me.PasteGroup.ResumeLayout(False)
-        Me.InputGroup.ResumeLayout(False)
-        Me.OutputGroup.ResumeLayout(False)
+        Me.OutputFileGroup.ResumeLayout(False)
+        Me.OutputClipboardGroup.ResumeLayout(False)
+        Me.InputFileGroup.ResumeLayout(False)
+        Me.InputClipboardGroup.ResumeLayout(False)
         Me.MainMenu.ResumeLayout(False)
         Me.MainMenu.PerformLayout()
         Me.ResumeLayout(False)
@@ -431,9 +431,9 @@ Partial Class Form1
     Friend WithEvents OutputBox As System.Windows.Forms.TextBox
     Friend WithEvents EncryptButton As System.Windows.Forms.Button
     Friend WithEvents DecryptButton As System.Windows.Forms.Button
-    Friend WithEvents TitleLabel As System.Windows.Forms.Label
-    Friend WithEvents PasswordLabel As System.Windows.Forms.Label
     Friend WithEvents OutputLabel As System.Windows.Forms.Label
+    Friend WithEvents InputLabel As System.Windows.Forms.Label
+    Friend WithEvents PasswordLabel As System.Windows.Forms.Label
     Friend WithEvents FooterLabel As System.Windows.Forms.Label
     Friend WithEvents CopyOutputButton As System.Windows.Forms.Button
     Friend WithEvents CopyInputButton As System.Windows.Forms.Button
@@ -443,10 +443,10 @@ Partial Class Form1
     Friend WithEvents OpenOutputButton As System.Windows.Forms.Button
     Friend WithEvents SaveInputButton As System.Windows.Forms.Button
     Friend WithEvents OpenInputButton As System.Windows.Forms.Button
-    Friend WithEvents SaveGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents PasteGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents InputGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents OutputGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents OutputFileGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents OutputClipboardGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents InputFileGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents InputClipboardGroup As System.Windows.Forms.GroupBox
     Friend WithEvents ClearInputButton As System.Windows.Forms.Button
     Friend WithEvents ClearOutputButton As System.Windows.Forms.Button
     Friend WithEvents MainMenu As System.Windows.Forms.MenuStrip
