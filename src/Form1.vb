@@ -10,15 +10,15 @@ Public Class Form1
             Rijndael.Key = Key ' key als KeyEigenschaft
             Rijndael.GenerateIV() 'IV wird generiert
             Dim IVData() As Byte = Rijndael.IV
-            Dim Base64IV As New System.IO.MemoryStream() 'Memory Stream Objekt
-            Base64IV.Write(IVData, 0, IVData.Length)
-            Dim CrpytoEncrpt As New System.Security.Cryptography.CryptoStream(Base64IV, Rijndael.CreateEncryptor(), System.Security.Cryptography.CryptoStreamMode.Write) ' crpyt.
+            Dim DataStream As New System.IO.MemoryStream() 'Memory Stream Objekt
+            DataStream.Write(IVData, 0, IVData.Length)
+            Dim CryptoEncrypt As New System.Security.Cryptography.CryptoStream(DataStream, Rijndael.CreateEncryptor(), System.Security.Cryptography.CryptoStreamMode.Write) ' crpyt.
             Dim EncryptData() As Byte = System.Text.Encoding.UTF8.GetBytes(PlainTextBox.Text) ' Encryptdata
-            CrpytoEncrpt.Write(EncryptData, 0, EncryptData.Length)
-            CrpytoEncrpt.FlushFinalBlock() ' flush the current buffer
-            Dim Base64EncrpytedData() As Byte = Base64IV.ToArray() ' convert data from memory stream
-            OutputBox.Text = Convert.ToBase64String(Base64EncrpytedData) 'Convert byte to base64data
-            CrpytoEncrpt.Close() ' close the crpyto stream
+            CryptoEncrypt.Write(EncryptData, 0, EncryptData.Length)
+            CryptoEncrypt.FlushFinalBlock() ' flush the current buffer
+            Dim EncryptedData() As Byte = DataStream.ToArray() ' convert data from memory stream
+            OutputBox.Text = Convert.ToBase64String(EncryptedData) 'Convert byte to base64data
+            CryptoEncrypt.Close() ' close the crpyto stream
             Rijndael.Clear() 'Rijdael clear
             PlainTextBox.Text = String.Empty
         Catch Fehler As Exception
@@ -34,17 +34,17 @@ Public Class Form1
             Dim MD5CryptoService As New System.Security.Cryptography.MD5CryptoServiceProvider() ' passwt hash erstellt
             Dim Key() As Byte = MD5CryptoService.ComputeHash(System.Text.Encoding.UTF8.GetBytes(PasswordBox.Text)) 'passwort 128-bit rijandael passwort
             MD5CryptoService.Clear() ' cleared
-            Dim Base64EncrpytedData() As Byte = Convert.FromBase64String(OutputBox.Text) 'convert Base64 strg to data
-            Dim Base64IV As New System.IO.MemoryStream(Base64EncrpytedData) 'create memory stream Base64 Data
+            Dim EncryptedData() As Byte = Convert.FromBase64String(OutputBox.Text) 'convert Base64 strg to data
+            Dim DataStream As New System.IO.MemoryStream(EncryptedData) 'create memory stream Base64 Data
             Dim IV(15) As Byte 'IV wird erstellt
-            Base64IV.Read(IV, 0, IVLaenge) ' IV lesen
+            DataStream.Read(IV, 0, IVLaenge) ' IV lesen
             Rijndael.IV = IV 'IV einstellen
             Rijndael.Key = Key ' Key wird eingestellt
-            Dim CrypoDecrpt As New System.Security.Cryptography.CryptoStream(Base64IV, Rijndael.CreateDecryptor(), System.Security.Cryptography.CryptoStreamMode.Read) 'CryptoStream Entschlüsselung
-            Dim DecryptetData(CInt((Base64IV.Length - IVLaenge))) As Byte 'Entschlüsselung wird erstellt
-            Dim ByteLaenge As Integer = CrypoDecrpt.Read(DecryptetData, 0, DecryptetData.Length) ' read Vorgang
-            PlainTextBox.Text = System.Text.Encoding.UTF8.GetString(DecryptetData, 0, ByteLaenge) ' Daten werden in plain text convertiert
-            CrypoDecrpt.Close()
+            Dim CryptoDecrypt As New System.Security.Cryptography.CryptoStream(DataStream, Rijndael.CreateDecryptor(), System.Security.Cryptography.CryptoStreamMode.Read) 'CryptoStream Entschlüsselung
+            Dim DecryptedData(CInt((DataStream.Length - IVLaenge))) As Byte 'Entschlüsselung wird erstellt
+            Dim ByteLaenge As Integer = CryptoDecrypt.Read(DecryptedData, 0, DecryptedData.Length) ' read Vorgang
+            PlainTextBox.Text = System.Text.Encoding.UTF8.GetString(DecryptedData, 0, ByteLaenge) ' Daten werden in plain text convertiert
+            CryptoDecrypt.Close()
             Rijndael.Clear() 'Cleared
         Catch Fehler As Exception
             MessageBox.Show("Ein Eingabefehler ist unterlaufen.")
