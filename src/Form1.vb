@@ -41,7 +41,7 @@ Public Class Form1
             Rijndael.IV = IV 'IV einstellen
             Rijndael.Key = Key ' Key wird eingestellt
             Dim CryptoDecrypt As New System.Security.Cryptography.CryptoStream(DataStream, Rijndael.CreateDecryptor(), System.Security.Cryptography.CryptoStreamMode.Read) 'CryptoStream Entschlüsselung
-            Dim DecryptedData(CInt((DataStream.Length - IVLaenge))) As Byte 'Entschlüsselung wird erstellt
+            Dim DecryptedData(CInt(DataStream.Length - IVLaenge)) As Byte 'Entschlüsselung wird erstellt
             Dim ByteLaenge As Integer = CryptoDecrypt.Read(DecryptedData, 0, DecryptedData.Length) ' read Vorgang
             PlainTextBox.Text = System.Text.Encoding.UTF8.GetString(DecryptedData, 0, ByteLaenge) ' Daten werden in plain text convertiert
             CryptoDecrypt.Close()
@@ -233,7 +233,7 @@ Public Class Form1
             'WebClient
             Dim UpdateClient As New System.Net.WebClient 'webclienet
 
-            Dim Currentversion As String = [String].Format("{0} - 13371337", My.Application.Info.Version.ToString())
+            Dim Currentversion As String = String.Format("{0} - 13371337", My.Application.Info.Version.ToString())
             Dim Onlineversion As String 'onlineversion
 
 
